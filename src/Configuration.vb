@@ -108,10 +108,8 @@ Partial Public Class Configuration
             NumericUpDown5.Value = Int(General.Height_to_change_page)
             General.Line_distance_from_first_line = MyReader.ReadLine()
             NumericUpDown6.Value = General.Line_distance_from_first_line
-            ' This line is consumed here even though it goes to the same control as the previous
-            ' one, so the reads after it stay aligned with the file.
             General.Line_distance_from_second_line = MyReader.ReadLine()
-            NumericUpDown6.Value = General.Line_distance_from_second_line
+            NumericUpDown7.Value = General.Line_distance_from_second_line
             General.Line_distance_from_3th_line = MyReader.ReadLine()
             NumericUpDown8.Value = General.Line_distance_from_3th_line
             General.Line_distance = MyReader.ReadLine()
@@ -326,10 +324,8 @@ Partial Public Class Configuration
             sw.WriteLine(NumericUpDown4.Value)
             sw.WriteLine(NumericUpDown3.Value)
             sw.WriteLine(NumericUpDown5.Value)
-            ' Two lines come from this control so that the count matches the two reads at the same
-            ' place when loading.
             sw.WriteLine(NumericUpDown6.Value)
-            sw.WriteLine(NumericUpDown6.Value)
+            sw.WriteLine(NumericUpDown7.Value)
             sw.WriteLine(NumericUpDown8.Value)
             sw.WriteLine(NumericUpDown9.Value)
             sw.WriteLine(NumericUpDown10.Value)
