@@ -23,7 +23,7 @@ Partial Public Class Configuration
     ''' <summary>
     ''' Reloads from the file, discarding any unsaved edits in this window.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         load_settings_from_config_file()
 
