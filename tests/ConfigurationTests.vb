@@ -23,7 +23,6 @@ Public Class ConfigurationTests
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Directory.SetCurrentDirectory(folder)
-        general.set_script_url_by_template = False
     End Sub
 
     ''' <summary>Writes the 69 lines that the load reads, "1" for each but the given ones.</summary>
