@@ -38,8 +38,8 @@ Partial Public Class Configuration
     ''' </summary>
     Sub load_settings_from_config_file()
 
+        Dim MyReader As System.IO.StreamReader = Nothing
         Try
-            Dim MyReader As System.IO.StreamReader
             ' The file is read as UTF-16 (Encoding.Unicode). It must match the encoding used when
             ' saving in Button3_Click.
             MyReader = New System.IO.StreamReader("config.txt", System.Text.Encoding.Unicode)
@@ -246,8 +246,6 @@ Partial Public Class Configuration
                 TextBox7.Text = General.script_password
             End If
 
-            ' The reader is closed here, after the last read has succeeded.
-            MyReader.Close()
         Catch ex As Exception
 
             ' Showing the message has its own Try, so nothing can escape from this method. It also
@@ -258,6 +256,10 @@ Partial Public Class Configuration
 
             End Try
 
+        Finally
+            ' The reader is closed whether or not every read succeeded, so the file is not left
+            ' locked for a later save.
+            If MyReader IsNot Nothing Then MyReader.Close()
         End Try
 
     End Sub

@@ -124,13 +124,14 @@ Public Class ConfigurationTests
     End Sub
 
     <Fact>
-    Public Sub Load_errors_show_the_message_and_keep_what_was_read()
+    Public Sub Load_errors_show_the_message_keep_what_was_read_and_free_the_file()
         Open()
         WriteConfig((0, "Before"), (14, "99999"), (59, "After"))
         Dim window = Open()
-        Assert.Equal({"There an error in config file!", "There an error in config file!"}, messages)
         Assert.Equal("Before", general.Head_Text_Line_1)
         Assert.Equal("", window.TextBox_Note.Text)
+        Assert.Equal({"There an error in config file!", "There an error in config file!"}, messages)
+        File.Open("config.txt", FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
     End Sub
 
     <Fact>
