@@ -196,13 +196,11 @@ Partial Public Class Configuration
             TextBox_Note.Text = General.Head_Note_Order_txt
             General.Order_Note_Font_size = MyReader.ReadLine()
             NumericUpDown47.Value = General.Order_Note_Font_size
-            Dim ignoretext = ""
-            ignoretext = MyReader.ReadLine()
+            Dim ignoretext As String = MyReader.ReadLine()
             TextBox9.Text = ignoretext
             ' Splitting on a single space means two spaces in a row give an empty entry in the
             ' ignore list.
-            Dim result As String() = Split(ignoretext, " ")
-            General.public_array_ignore_values = result
+            General.public_array_ignore_values = Split(ignoretext, " ")
             General.Active_on_start = MyReader.ReadLine()
             ' 0 turns the option off and any other value turns it on. The save writes only "1" or
             ' "0".
